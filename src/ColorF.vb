@@ -1,0 +1,3 @@
+Public Structure ColorF
+    Public R, G, B, A As Single
+End Structure

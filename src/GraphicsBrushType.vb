@@ -1,0 +1,5 @@
+Public Enum GraphicsBrushType
+    Solid = 0
+    LinearGradient
+    RadialGradient
+End Enum

@@ -1,0 +1,2 @@
+Public MustInherit Class GraphicsFontBase
+End Class

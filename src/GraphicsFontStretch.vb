@@ -1,0 +1,5 @@
+Public Enum GraphicsFontStretch
+    Normal = 0
+    Condensed
+    Expanded
+End Enum

@@ -1,0 +1,5 @@
+Public Enum GraphicsFontStyle
+    Normal = 0
+    Oblique
+    Italic
+End Enum

@@ -1,0 +1,4 @@
+Public Enum GraphicsFontWeight
+    Normal = 0
+    Bold
+End Enum

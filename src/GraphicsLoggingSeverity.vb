@@ -1,0 +1,5 @@
+Public Enum GraphicsLoggingSeverity
+    Info = 0
+    Warning
+    [Error]
+End Enum

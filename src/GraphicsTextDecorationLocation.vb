@@ -1,0 +1,5 @@
+Public Enum GraphicsTextDecorationLocation
+    Underline = 0
+    Overline
+    Strikethrough
+End Enum

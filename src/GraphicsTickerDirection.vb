@@ -1,0 +1,4 @@
+Public Enum GraphicsTickerDirection
+    Forward = 0
+    Backward
+End Enum

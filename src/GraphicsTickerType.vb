@@ -1,0 +1,4 @@
+Public Enum GraphicsTickerType
+    Crawl = 0
+    Roll
+End Enum

@@ -1,0 +1,2 @@
+Public Interface IGraphicsInterface
+End Interface
